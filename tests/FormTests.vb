@@ -1,7 +1,3 @@
-Imports System.Reflection
-Imports System.Windows.Forms
-Imports Xunit
-
 Public Class FormTests
 
     <Fact>
