@@ -208,6 +208,7 @@ Public Class Form
         End If
 
         ' The same 21 pairwise checks run again, now on the sorted values.
+Recheck:
         If ran = ran2 Then
             ran2 = rnd.Next(1, 37)        '1から36の間の整数値
         End If
@@ -383,6 +384,11 @@ Public Class Form
             tmp = ran6
             ran6 = ran7
             ran7 = tmp
+        End If
+        ' A redraw can equal a number that was already checked. Equal numbers sit side by side
+        ' once sorted, so the checks and the sort run again until no two neighbours are equal.
+        If ran = ran2 Or ran2 = ran3 Or ran3 = ran4 Or ran4 = ran5 Or ran5 = ran6 Or ran6 = ran7 Then
+            GoTo Recheck
         End If
 
         ' Assigning an Integer to Text relies on Visual Basic's implicit conversion to String, so

@@ -1,17 +1,17 @@
 Public Class FormTests
 
     <Fact>
-    Public Sub StartShowsSevenAscendingNumbersFrom1To36OnEveryClick()
+    Public Sub StartShowsSevenDifferentAscendingNumbersFrom1To36OnEveryClick()
         Using frm As New Global.loto7.Form
             frm.Show()
             Dim labels() As Label = {frm.Label1, frm.label2, frm.Label3, frm.Label4, frm.Label5, frm.Label6, frm.Label8}
-            For click As Integer = 1 To 200
+            For click As Integer = 1 To 5000
                 frm.Button1.PerformClick()
                 Dim previous As Integer = 1
                 For Each lbl As Label In labels
                     Dim n As Integer = Integer.Parse(lbl.Text)
                     Assert.InRange(n, previous, 36)
-                    previous = n
+                    previous = n + 1
                 Next
                 Assert.Equal("", frm.Label7.Text)
             Next
